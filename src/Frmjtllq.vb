@@ -27,7 +27,7 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
         On Error GoTo L0
         If ListBox1.SelectedIndex < 0 Then Exit Sub
         ' Items hold bare file names, and the full path is rebuilt from the startup folder.
-        PictureBox1.Load(Application.StartupPath & "\IMG\" & ListBox1.Items.Item(ListBox1.SelectedIndex))
+        PictureBox1.Load(System.IO.Path.Combine(Application.StartupPath, "IMG", ListBox1.Items.Item(ListBox1.SelectedIndex)))
         Exit Sub
 L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
