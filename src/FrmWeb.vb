@@ -56,8 +56,6 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
         My.Computer.FileSystem.WriteAllText("hadsky.dat", TMA, True)
         Exit Sub
 L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        ' The entry is still taken off the list when the registry delete fails.
-        If ListBox1.SelectedIndex >= 0 Then ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
