@@ -7,9 +7,9 @@ Public Class FrmjtllqTests
 
     Public Sub New()
         Directory.CreateDirectory(imgFolder)
-        For Each name In {"a.png", "b.png"}
-            Using picture As New Bitmap(If(name = "a.png", 10, 20), 5)
-                picture.Save(Path.Combine(imgFolder, name), Imaging.ImageFormat.Png)
+        For Each width In {10, 20}
+            Using picture As New Bitmap(width, 5)
+                picture.Save(Path.Combine(imgFolder, width & ".png"), Imaging.ImageFormat.Png)
             End Using
         Next
         form.Show()
@@ -27,22 +27,22 @@ Public Class FrmjtllqTests
 
     <Fact>
     Public Sub OpenListsTheFilesOfImg()
-        Assert.Equal({"a.png", "b.png"}, Listed())
+        Assert.Equal({"10.png", "20.png"}, Listed())
     End Sub
 
     <Fact>
     Public Sub SelectingAnEntryShowsThatFile()
-        form.ListBox1.SelectedItem = "b.png"
+        form.ListBox1.SelectedItem = "20.png"
         Assert.Equal(20, form.PictureBox1.Image.Width)
     End Sub
 
     <Fact>
     Public Sub DeleteRemovesTheSelectedFileAndEntry()
-        form.ListBox1.SelectedItem = "a.png"
+        form.ListBox1.SelectedItem = "10.png"
         form.删除ToolStripMenuItem.PerformClick()
 
-        Assert.False(File.Exists(Path.Combine(imgFolder, "a.png")))
-        Assert.Equal({"b.png"}, Listed())
+        Assert.False(File.Exists(Path.Combine(imgFolder, "10.png")))
+        Assert.Equal({"20.png"}, Listed())
     End Sub
 
     <Fact>
