@@ -13,10 +13,11 @@ Public Class FrmWeb
         ' and DWORD 4 puts the domain in the Restricted Sites zone.
         kk = regKey.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings\ZoneMap\Domains\" & TextBox1.Text)
         kk.SetValue("*", "4", RegistryValueKind.DWord)
+        kk.Close()
         ListBox1.Items.Add(TextBox1.Text)
         ' The file is rebuilt from the whole list after every change, one CRLF-terminated entry
         ' per line, so its order matches the list box.
-        Kill("hadsky.dat")
+        If System.IO.File.Exists("hadsky.dat") Then Kill("hadsky.dat")
         For i = 0 To ListBox1.Items.Count - 1
             TMA = TMA & ListBox1.Items(i) & (Chr(13) & Chr(10))
         Next
@@ -49,7 +50,7 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
         ' which raises and goes to the handler.
         regKey.DeleteSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings\ZoneMap\Domains\" & ListBox1.Items.Item(ListBox1.SelectedIndex))
         ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
-        Kill("hadsky.dat")
+        If System.IO.File.Exists("hadsky.dat") Then Kill("hadsky.dat")
         For i = 0 To ListBox1.Items.Count - 1
             TMA = TMA & ListBox1.Items(i) & (Chr(13) & Chr(10))
         Next

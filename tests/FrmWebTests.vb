@@ -39,6 +39,16 @@ Public Class FrmWebTests
     End Sub
 
     <Fact>
+    Public Sub FirstAddMakesHadskyDat()
+        File.Delete("hadsky.dat")
+        form.Show()
+        form.TextBox1.Text = "example.com"
+        form.Button1.PerformClick()
+
+        Assert.Equal("example.com" & vbCrLf, File.ReadAllText("hadsky.dat"))
+    End Sub
+
+    <Fact>
     Public Sub DeleteRemovesTheKeyAndTheEntry()
         Registry.CurrentUser.CreateSubKey(Domains & "example.com").Close()
         Open("example.com" & vbCrLf & "ads.test.org" & vbCrLf)
