@@ -19,7 +19,7 @@ Public Class FrmWeb
         ' per line, so its order matches the list box.
         If System.IO.File.Exists("hadsky.dat") Then Kill("hadsky.dat")
         For i = 0 To ListBox1.Items.Count - 1
-            TMA = TMA & ListBox1.Items(i) & (Chr(13) & Chr(10))
+            TMA = TMA & ListBox1.Items(i) & vbCrLf
         Next
         My.Computer.FileSystem.WriteAllText("hadsky.dat", TMA, True)
         TextBox1.Text = ""
@@ -52,7 +52,7 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
         ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
         If System.IO.File.Exists("hadsky.dat") Then Kill("hadsky.dat")
         For i = 0 To ListBox1.Items.Count - 1
-            TMA = TMA & ListBox1.Items(i) & (Chr(13) & Chr(10))
+            TMA = TMA & ListBox1.Items(i) & vbCrLf
         Next
         My.Computer.FileSystem.WriteAllText("hadsky.dat", TMA, True)
         Exit Sub
