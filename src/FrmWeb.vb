@@ -5,23 +5,23 @@ Public Class FrmWeb
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error GoTo L0
         Dim regKey As RegistryKey
-        Dim kk As RegistryKey
+        Dim domainKey As RegistryKey
         Dim i As Integer
-        Dim TMA As String = ""
+        Dim listText As String = ""
         regKey = Registry.CurrentUser
         ' Each domain gets its own key under ZoneMap\Domains. The "*" value covers every protocol,
         ' and DWORD 4 puts the domain in the Restricted Sites zone.
-        kk = regKey.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings\ZoneMap\Domains\" & TextBox1.Text)
-        kk.SetValue("*", "4", RegistryValueKind.DWord)
-        kk.Close()
+        domainKey = regKey.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings\ZoneMap\Domains\" & TextBox1.Text)
+        domainKey.SetValue("*", "4", RegistryValueKind.DWord)
+        domainKey.Close()
         ListBox1.Items.Add(TextBox1.Text)
         ' The file is rebuilt from the whole list after every change, one CRLF-terminated entry
         ' per line, so its order matches the list box.
         If System.IO.File.Exists("hadsky.dat") Then Kill("hadsky.dat")
         For i = 0 To ListBox1.Items.Count - 1
-            TMA = TMA & ListBox1.Items(i) & vbCrLf
+            listText = listText & ListBox1.Items(i) & vbCrLf
         Next
-        My.Computer.FileSystem.WriteAllText("hadsky.dat", TMA, True)
+        My.Computer.FileSystem.WriteAllText("hadsky.dat", listText, True)
         TextBox1.Text = ""
 
         Exit Sub
@@ -43,7 +43,7 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
         On Error GoTo L0
         Dim regKey As RegistryKey
         Dim i As Integer
-        Dim TMA As String = ""
+        Dim listText As String = ""
 
         regKey = Registry.CurrentUser
         ' The selected entry is used as the subkey name. With nothing selected the index is -1,
@@ -52,9 +52,9 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
         ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
         If System.IO.File.Exists("hadsky.dat") Then Kill("hadsky.dat")
         For i = 0 To ListBox1.Items.Count - 1
-            TMA = TMA & ListBox1.Items(i) & vbCrLf
+            listText = listText & ListBox1.Items(i) & vbCrLf
         Next
-        My.Computer.FileSystem.WriteAllText("hadsky.dat", TMA, True)
+        My.Computer.FileSystem.WriteAllText("hadsky.dat", listText, True)
         Exit Sub
 L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
