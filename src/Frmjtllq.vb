@@ -19,7 +19,7 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ' The right click only opens the menu at the cursor, so the menu items act on
             ' whichever entry is already selected.
-            ContextMenuStrip1.Show(New Point(Control.MousePosition.X, Control.MousePosition.Y))
+            ContextMenuStrip1.Show(Control.MousePosition)
         End If
     End Sub
 
