@@ -3,7 +3,7 @@ Imports Microsoft.Win32
 
 Public Class FrmWeb
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
-        On Error GoTo L0
+        On Error GoTo ErrorHandler
         Dim regKey As RegistryKey
         Dim domainKey As RegistryKey
         Dim i As Integer
@@ -25,7 +25,7 @@ Public Class FrmWeb
         TextBox1.Text = ""
 
         Exit Sub
-L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
+ErrorHandler: MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Private Sub FrmWeb_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -40,7 +40,7 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        On Error GoTo L0
+        On Error GoTo ErrorHandler
         Dim regKey As RegistryKey
         Dim i As Integer
         Dim listText As String = ""
@@ -56,7 +56,7 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
         Next
         My.Computer.FileSystem.WriteAllText("hadsky.dat", listText, True)
         Exit Sub
-L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
+ErrorHandler: MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged

@@ -4,7 +4,7 @@
 Public Class Frmjtllq
 
     Private Sub Frmjtllq_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        On Error GoTo L0
+        On Error GoTo ErrorHandler
         ' If the IMG folder is missing, GetFiles raises and the error is shown instead of a list.
         Dim dir As New System.IO.DirectoryInfo(Application.StartupPath & "\IMG")
         ListBox1.Items.Clear()
@@ -12,7 +12,7 @@ Public Class Frmjtllq
             ListBox1.Items.Add(file.Name)
         Next
         Exit Sub
-L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
+ErrorHandler: MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Private Sub ListBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDown
@@ -24,26 +24,26 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
-        On Error GoTo L0
+        On Error GoTo ErrorHandler
         If ListBox1.SelectedIndex < 0 Then Exit Sub
         ' Items hold bare file names, and the full path is rebuilt from the startup folder.
         PictureBox1.Load(System.IO.Path.Combine(Application.StartupPath, "IMG", ListBox1.Items.Item(ListBox1.SelectedIndex)))
         Exit Sub
-L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
+ErrorHandler: MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Private Sub 删除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除ToolStripMenuItem.Click
-        On Error GoTo L0
+        On Error GoTo ErrorHandler
         ' The file is deleted before the entry is removed, so a failed delete leaves the entry
         ' listed.
         Kill(Application.StartupPath & "\IMG\" & ListBox1.Items.Item(ListBox1.SelectedIndex))
         ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
         Exit Sub
-L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
+ErrorHandler: MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Private Sub 删除全部ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除全部ToolStripMenuItem.Click
-        On Error GoTo L0
+        On Error GoTo ErrorHandler
         If MessageBox.Show("您确定要删除全部截图文件吗？", "提示", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
             Dim i As Integer
             For i = 0 To ListBox1.Items.Count - 1
@@ -54,7 +54,7 @@ L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, Message
             ListBox1.Items.Clear()
         End If
         Exit Sub
-L0:     MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
+ErrorHandler: MessageBox.Show(Err.Description, "提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Private Sub Frmjtllq_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
